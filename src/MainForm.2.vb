@@ -34,7 +34,7 @@ Partial Public Class MainForm
     ''' proportionally, fills the size combos and the menu, then builds the keypad and the word list
     ''' while stepping the splash meter 25, 50, 75, 90, 100.
     ''' </summary>
-    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         ' Opacity is a fraction where 1.0 is fully opaque, and WinForms clamps larger values, so
         ' 100 means fully opaque.
         Opacity = 100
@@ -258,6 +258,14 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
+    ''' Fills the sorted WordList from the word library that ships beside the program, a UTF-8 file
+    ''' with one word a line.
+    ''' </summary>
+    Private Sub LoadWords()
+        WordList.Items.AddRange(IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "WordLibrary.txt"), System.Text.Encoding.UTF8))
+    End Sub
+
+    ''' <summary>
     ''' End stops the process at once. FormClosing and FormClosed handlers do not run.
     ''' </summary>
     Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
@@ -270,12 +278,12 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Records the grab point in client coordinates for dragging the borderless form.
     ''' </summary>
-    Private Sub MainForm_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MainForm_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         PresentX = e.X
         PresentY = e.Y
     End Sub
 
-    Private Sub MainForm_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub MainForm_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Dim Hor As Single
         Dim Ver As Single
         ' MouseButtons.None is 0, so any held button drags.
@@ -311,7 +319,7 @@ Partial Public Class MainForm
         NewCharacterAdd("1", 1)
     End Sub
 
-    Private Sub ManglishFontSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ManglishFontSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManglishFontSize.SelectedIndexChanged
         Dim diff As Integer
         ' One diff is applied to both boxes, so their size gap is kept. For example, at 15 and 12,
         ' choosing 20 gives 20 and 17.
@@ -324,15 +332,15 @@ Partial Public Class MainForm
         End Using
     End Sub
 
-    Private Sub CopyButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub CopyButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CopyButton.MouseMove
         CopyButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub CopyButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub CopyButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles CopyButton.MouseUp
         CopyButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyButton.Click
         CopyButton.BorderStyle = BorderStyle.Fixed3D
         ' Whitespace-only text is not copied. Otherwise the full, untrimmed text goes to the
         ' clipboard.
@@ -342,7 +350,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         Dim Res As String
         ClearButton.BorderStyle = BorderStyle.Fixed3D
         If Len(Trim(EditorTextBox.Text)) > 0 Then
@@ -355,34 +363,34 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub ClearButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ClearButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseMove
         ClearButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub ClearButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub ClearButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ClearButton.MouseUp
         ClearButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         HelpButton.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
-    Private Sub HelpButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HelpButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HelpButton.MouseMove
         HelpButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub HelpButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub HelpButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles HelpButton.MouseUp
         HelpButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub AboutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub AboutButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutButton.Click
         AboutButton.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
-    Private Sub AboutButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub AboutButton_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AboutButton.MouseMove
         AboutButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
-    Private Sub AboutButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub AboutButton_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AboutButton.MouseUp
         AboutButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 

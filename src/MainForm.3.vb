@@ -98,250 +98,246 @@ Partial Public Class MainForm
         NewCharacterAdd(DirectCast("വ്വ", String), 3)
     End Sub
 
-    ''' <summary>
-    ''' This handler and those after it have no Handles clause. A click reaches them only where they
-    ''' are attached with AddHandler.
-    ''' </summary>
-    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
         NewCharacterAdd(DirectCast("ശ്ല", String), 3)
     End Sub
 
-    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
         NewCharacterAdd(DirectCast("ശ്ശ", String), 3)
     End Sub
 
-    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
         NewCharacterAdd(DirectCast("സ്ല", String), 3)
     End Sub
 
-    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
         NewCharacterAdd(DirectCast("സ്സ", String), 3)
     End Sub
 
-    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
         NewCharacterAdd(DirectCast("ഹ്ല", String), 3)
     End Sub
 
-    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
         ' സ്റ്റ chains three consonants with two viramas between them. That is five code units, so
         ' 5.
         NewCharacterAdd(DirectCast("സ്റ്റ", String), 5)
     End Sub
 
-    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
         NewCharacterAdd(DirectCast("ഡ്ഡ", String), 3)
     End Sub
 
-    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
         NewCharacterAdd(DirectCast("ബ്ധ", String), 3)
     End Sub
 
-    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
         NewCharacterAdd(DirectCast("ബ്ദ", String), 3)
     End Sub
 
-    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
         NewCharacterAdd(DirectCast("ച്ഛ", String), 3)
     End Sub
 
-    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
         NewCharacterAdd(DirectCast("ഹ്മ", String), 3)
     End Sub
 
-    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click
         NewCharacterAdd(DirectCast("ഹ്ന", String), 3)
     End Sub
 
-    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button118.Click
         NewCharacterAdd(DirectCast("ന്ധ", String), 3)
     End Sub
 
-    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button119.Click
         NewCharacterAdd(DirectCast("ത്സ", String), 3)
     End Sub
 
-    Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button120.Click
         NewCharacterAdd(DirectCast("ജ്ജ", String), 3)
     End Sub
 
-    Private Sub Button121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button121.Click
         NewCharacterAdd(DirectCast("ണ്മ", String), 3)
     End Sub
 
-    Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button122.Click
         NewCharacterAdd(DirectCast("സ്ഥ", String), 3)
     End Sub
 
-    Private Sub Button123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button123.Click
         NewCharacterAdd(DirectCast("ന്ഥ", String), 3)
     End Sub
 
-    Private Sub Button124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button124.Click
         NewCharacterAdd(DirectCast("ജ്ഞ", String), 3)
     End Sub
 
-    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button125.Click
         NewCharacterAdd(DirectCast("ത്ഭ", String), 3)
     End Sub
 
-    Private Sub Button126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button126.Click
         NewCharacterAdd(DirectCast("ഗ്മ", String), 3)
     End Sub
 
-    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button127.Click
         NewCharacterAdd(DirectCast("ശ്ച", String), 3)
     End Sub
 
-    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button128.Click
         NewCharacterAdd(DirectCast("ണ്ഡ", String), 3)
     End Sub
 
-    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button129.Click
         NewCharacterAdd(DirectCast("ത്മ", String), 3)
     End Sub
 
-    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button130.Click
         NewCharacterAdd(DirectCast("ക്ത", String), 3)
     End Sub
 
-    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
         NewCharacterAdd(DirectCast("ഗ്ന", String), 3)
     End Sub
 
-    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button132.Click
         ' ൻറ is the chillu ൻ followed directly by റ, with no virama between them. That is two code
         ' units, so 2.
         NewCharacterAdd(DirectCast("ൻറ", String), 2)
     End Sub
 
-    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
         NewCharacterAdd(DirectCast("ഷ്ട", String), 3)
     End Sub
 
-    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button134.Click
         NewCharacterAdd(DirectCast("റ്റ", String), 3)
     End Sub
 
-    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
         ' Vowel signs from here on carry no consonant of their own. Each is one code unit placed
         ' after whatever precedes the caret, so 1.
         NewCharacterAdd(DirectCast("ാ", String), 1)
     End Sub
 
-    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
         NewCharacterAdd(DirectCast("ി", String), 1)
     End Sub
 
-    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button137.Click
         NewCharacterAdd(DirectCast("ീ", String), 1)
     End Sub
 
-    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
         NewCharacterAdd(DirectCast("ു", String), 1)
     End Sub
 
-    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
         NewCharacterAdd(DirectCast("ൂ", String), 1)
     End Sub
 
-    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button140.Click
         NewCharacterAdd(DirectCast("ൃ", String), 1)
     End Sub
 
-    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
         NewCharacterAdd(DirectCast("െ", String), 1)
     End Sub
 
-    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button142.Click
         NewCharacterAdd(DirectCast("േ", String), 1)
     End Sub
 
-    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button143.Click
         NewCharacterAdd(DirectCast("ൗ", String), 1)
     End Sub
 
-    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button144.Click
         ' The virama on its own. Inserted after a consonant, it lets that consonant join with the
         ' next one typed.
         NewCharacterAdd(DirectCast("്", String), 1)
     End Sub
 
-    Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button145.Click
         NewCharacterAdd(DirectCast("ം", String), 1)
     End Sub
 
-    Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button146.Click
         NewCharacterAdd(DirectCast("ഃ", String), 1)
     End Sub
 
-    Private Sub Button147_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button147_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button147.Click
         ' Virama plus യ is two units, so 2. Placed after a consonant, it forms that consonant's
         ' ya-sign conjunct.
         NewCharacterAdd(DirectCast("്യ", String), 2)
     End Sub
 
-    Private Sub Button148_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button148_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button148.Click
         NewCharacterAdd(DirectCast("്വ", String), 2)
     End Sub
 
-    Private Sub Button149_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button149_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button149.Click
         NewCharacterAdd(DirectCast("്ര", String), 2)
     End Sub
 
-    Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button150.Click
         NewCharacterAdd(DirectCast("ൈ", String), 2)
     End Sub
 
-    Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button151.Click
         NewCharacterAdd(DirectCast("ൊ", String), 2)
     End Sub
 
-    Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button152.Click
         NewCharacterAdd(DirectCast("ോ", String), 2)
     End Sub
 
-    Private Sub Button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button153.Click
         NewCharacterAdd(DirectCast("ൌ", String), 2)
     End Sub
 
-    Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button154.Click
         ' Single-code-point symbols, each passed with 1.
         NewCharacterAdd(DirectCast("൰", String), 1)
     End Sub
 
-    Private Sub Button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button155.Click
         NewCharacterAdd(DirectCast("൱", String), 1)
     End Sub
 
-    Private Sub Button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button156.Click
         NewCharacterAdd(DirectCast("൲", String), 1)
     End Sub
 
-    Private Sub Button157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button157.Click
         NewCharacterAdd(DirectCast("൳", String), 1)
     End Sub
 
-    Private Sub Button158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button158.Click
         NewCharacterAdd(DirectCast("൴", String), 1)
     End Sub
 
-    Private Sub Button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button159.Click
         NewCharacterAdd(DirectCast("൵", String), 1)
     End Sub
 
-    Private Sub Button160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button160.Click
         NewCharacterAdd(DirectCast("൹", String), 1)
     End Sub
 
-    Private Sub Button161_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button161_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button161.Click
         NewCharacterAdd(DirectCast("ഽ", String), 1)
     End Sub
 
-    Private Sub Button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button162.Click
         NewCharacterAdd(DirectCast("ൡ", String), 1)
     End Sub
 
-    Private Sub Button163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button163.Click
         ' The suggestion list is hidden before the space goes in. Among the letter keys here, only
         ' ണ്ട does the same.
         SuggestionBox.Visible = False
@@ -349,7 +345,7 @@ Partial Public Class MainForm
         NewCharacterAdd(DirectCast(" ", String), 1)
     End Sub
 
-    Private Sub Button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button164.Click
         ' The suggestion list is hidden here as well, before the conjunct is inserted.
         SuggestionBox.Visible = False
         NewCharacterAdd(DirectCast("ണ്ട", String), 3)
@@ -360,7 +356,7 @@ Partial Public Class MainForm
     ''' where that unit was. Only one unit goes per press, so a three-unit conjunct such as ത്ത
     ''' takes three presses to clear.
     ''' </summary>
-    Private Sub Button169_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button169_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button169.Click
         SuggestionBox.Visible = False
         ' SelectionStart is the 0-based caret index, which is also the count of characters before
         ' the caret. A Single holds whole numbers exactly up to 16,777,216, so storing the index
@@ -391,7 +387,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' New-line key. It inserts vbNewLine at the caret, which is two characters, CR and LF.
     ''' </summary>
-    Private Sub Button170_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button170_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button170.Click
         SuggestionBox.Visible = False
         Dim _SS As Single = EditorTextBox.SelectionStart
         ' Mid(text, 1, _SS) is everything before the caret, and Mid(text, _SS + 1, ...) is
@@ -841,123 +837,119 @@ Partial Public Class MainForm
         ZoomView.Text = "വ്വ"
     End Sub
 
-    ''' <summary>
-    ''' This one has no Handles clause either. The preview updates only where it is attached with
-    ''' AddHandler.
-    ''' </summary>
-    Private Sub Button106_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button106_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button106.MouseMove
         ZoomView.Text = "ശ്ല"
     End Sub
 
-    Private Sub Button107_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button107_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button107.MouseMove
         ZoomView.Text = "ശ്ശ"
     End Sub
 
-    Private Sub Button108_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button108_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button108.MouseMove
         ZoomView.Text = "സ്ല"
     End Sub
 
-    Private Sub Button109_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button109_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button109.MouseMove
         ZoomView.Text = "സ്സ"
     End Sub
 
-    Private Sub Button110_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button110_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button110.MouseMove
         ZoomView.Text = "ഹ്ല"
     End Sub
 
-    Private Sub Button111_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button111_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button111.MouseMove
         ZoomView.Text = "സ്റ്റ"
     End Sub
 
-    Private Sub Button112_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button112_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button112.MouseMove
         ZoomView.Text = "ഡ്ഡ"
     End Sub
 
-    Private Sub Button113_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button113_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button113.MouseMove
         ZoomView.Text = "ബ്ധ"
     End Sub
 
-    Private Sub Button114_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button114_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button114.MouseMove
         ZoomView.Text = "ബ്ദ"
     End Sub
 
-    Private Sub Button115_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button115_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button115.MouseMove
         ZoomView.Text = "ച്ഛ"
     End Sub
 
-    Private Sub Button116_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button116_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button116.MouseMove
         ZoomView.Text = "ഹ്മ"
     End Sub
 
-    Private Sub Button117_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button117_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button117.MouseMove
         ZoomView.Text = "ഹ്ന"
     End Sub
 
-    Private Sub Button118_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button118_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button118.MouseMove
         ZoomView.Text = "ന്ധ"
     End Sub
 
-    Private Sub Button119_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button119_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button119.MouseMove
         ZoomView.Text = "ത്സ"
     End Sub
 
-    Private Sub Button120_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button120_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button120.MouseMove
         ZoomView.Text = "ജ്ജ"
     End Sub
 
-    Private Sub Button121_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button121_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button121.MouseMove
         ZoomView.Text = "ണ്മ"
     End Sub
 
-    Private Sub Button122_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button122_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button122.MouseMove
         ZoomView.Text = "സ്ഥ"
     End Sub
 
-    Private Sub Button123_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button123_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button123.MouseMove
         ZoomView.Text = "ന്ഥ"
     End Sub
 
-    Private Sub Button124_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button124_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button124.MouseMove
         ZoomView.Text = "ജ്ഞ"
     End Sub
 
-    Private Sub Button125_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button125_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button125.MouseMove
         ZoomView.Text = "ത്ഭ"
     End Sub
 
-    Private Sub Button126_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button126_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button126.MouseMove
         ZoomView.Text = "ഗ്മ"
     End Sub
 
-    Private Sub Button127_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button127_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button127.MouseMove
         ZoomView.Text = "ശ്ച"
     End Sub
 
-    Private Sub Button128_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button128_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button128.MouseMove
         ZoomView.Text = "ണ്ഡ"
     End Sub
 
-    Private Sub Button129_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button129_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button129.MouseMove
         ZoomView.Text = "ത്മ"
     End Sub
 
-    Private Sub Button130_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button130_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button130.MouseMove
         ZoomView.Text = "ക്ത"
     End Sub
 
-    Private Sub Button131_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button131_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button131.MouseMove
         ZoomView.Text = "ഗ്ന"
     End Sub
 
-    Private Sub Button132_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button132_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button132.MouseMove
         ZoomView.Text = "ൻറ"
     End Sub
 
-    Private Sub Button133_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button133_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button133.MouseMove
         ZoomView.Text = "ഷ്ട"
     End Sub
 
-    Private Sub Button134_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button134_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button134.MouseMove
         ZoomView.Text = "റ്റ"
     End Sub
 
@@ -965,126 +957,126 @@ Partial Public Class MainForm
     ''' Vowel signs are previewed alone, with no consonant before them, so the font decides how the
     ''' bare sign is drawn.
     ''' </summary>
-    Private Sub Button135_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button135_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button135.MouseMove
         ZoomView.Text = "ാ"
     End Sub
 
-    Private Sub Button136_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button136_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button136.MouseMove
         ZoomView.Text = "ി"
     End Sub
 
-    Private Sub Button137_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button137_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button137.MouseMove
         ZoomView.Text = "ീ"
     End Sub
 
-    Private Sub Button138_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button138_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button138.MouseMove
         ZoomView.Text = "ു"
     End Sub
 
-    Private Sub Button139_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button139_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button139.MouseMove
         ZoomView.Text = "ൂ"
     End Sub
 
-    Private Sub Button140_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button140_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button140.MouseMove
         ZoomView.Text = "ൃ"
     End Sub
 
-    Private Sub Button141_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button141_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button141.MouseMove
         ZoomView.Text = "െ"
     End Sub
 
-    Private Sub Button142_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button142_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button142.MouseMove
         ZoomView.Text = "േ"
     End Sub
 
-    Private Sub Button143_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button143_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button143.MouseMove
         ZoomView.Text = "ൗ"
     End Sub
 
-    Private Sub Button144_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button144_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button144.MouseMove
         ZoomView.Text = "്"
     End Sub
 
-    Private Sub Button145_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button145_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button145.MouseMove
         ZoomView.Text = "ം"
     End Sub
 
-    Private Sub Button146_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button146_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button146.MouseMove
         ZoomView.Text = "ഃ"
     End Sub
 
-    Private Sub Button147_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button147_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button147.MouseMove
         ZoomView.Text = "്യ"
     End Sub
 
-    Private Sub Button148_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button148_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button148.MouseMove
         ZoomView.Text = "്വ"
     End Sub
 
-    Private Sub Button149_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button149_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button149.MouseMove
         ZoomView.Text = "്ര"
     End Sub
 
-    Private Sub Button150_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button150_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button150.MouseMove
         ZoomView.Text = "ൈ"
     End Sub
 
-    Private Sub Button151_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button151_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button151.MouseMove
         ZoomView.Text = "ൊ"
     End Sub
 
-    Private Sub Button152_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button152_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button152.MouseMove
         ZoomView.Text = "ോ"
     End Sub
 
-    Private Sub Button153_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button153_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button153.MouseMove
         ZoomView.Text = "ൌ"
     End Sub
 
-    Private Sub Button154_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button154_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button154.MouseMove
         ZoomView.Text = "൰"
     End Sub
 
-    Private Sub Button155_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button155_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button155.MouseMove
         ZoomView.Text = "൱"
     End Sub
 
-    Private Sub Button156_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button156_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button156.MouseMove
         ZoomView.Text = "൲"
     End Sub
 
-    Private Sub Button157_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button157_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button157.MouseMove
         ZoomView.Text = "൳"
     End Sub
 
-    Private Sub Button158_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button158_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button158.MouseMove
         ZoomView.Text = "൴"
     End Sub
 
-    Private Sub Button159_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button159_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button159.MouseMove
         ZoomView.Text = "൵"
     End Sub
 
-    Private Sub Button160_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button160_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button160.MouseMove
         ZoomView.Text = "൹"
     End Sub
 
-    Private Sub Button161_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button161_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button161.MouseMove
         ZoomView.Text = "ഽ"
     End Sub
 
-    Private Sub Button162_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button162_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button162.MouseMove
         ZoomView.Text = "ൡ"
     End Sub
 
     ''' <summary>
     ''' The space key previews a single space, which leaves the box looking empty.
     ''' </summary>
-    Private Sub Button163_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button163_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button163.MouseMove
         ZoomView.Text = " "
     End Sub
 
-    Private Sub Button164_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Button164_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button164.MouseMove
         ZoomView.Text = "ണ്ട"
     End Sub
 End Class

@@ -1,22 +1,22 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub MenuButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MenuButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuButton.Click
         ' The sunken border marks the button as pressed while the menu list is open. MouseMove and
         ' MouseUp put the single border back.
         MenuButton.BorderStyle = BorderStyle.Fixed3D
         MenuListBox.Visible = True
     End Sub
 
-    Private Sub MenuButton_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub MenuButton_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MenuButton.MouseMove
         MenuButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
 
-    Private Sub MenuButton_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub MenuButton_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MenuButton.MouseUp
         MenuButton.BorderStyle = BorderStyle.FixedSingle
     End Sub
  
-    Private Sub MenuListBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub MenuListBox_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MenuListBox.SelectedIndexChanged
         MenuListBox.Visible = False
  
         Dim SW, SH As Single

@@ -1,13 +1,13 @@
 Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub EditorTextBox_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub EditorTextBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles EditorTextBox.Click
         SuggestionBox.Visible = False
     End Sub
     Private Sub EditorTextBox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
 
     End Sub
-    Private Sub SuggestionBox_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SuggestionBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SuggestionBox.Click
 
 
         Dim n, temp As Single
@@ -44,11 +44,11 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub ManglishTextBox_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ManglishTextBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ManglishTextBox.Click
         SuggestionBox.Visible = False
     End Sub
 
-    Private Sub ManglishTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ManglishTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ManglishTextBox.KeyPress
 
         If e.KeyChar = " " And Len(Trim(ManglishDispay.Text)) > 0 Then
             ' The length counts the trailing space, so "ka" is sent as "ka " with length 3.

@@ -11,7 +11,7 @@ Partial Public Class MainForm
     ''' written as letter, virama, letter is three. Empty or all-space input leaves the display
     ''' empty because the loop never runs.
     ''' </summary>
-    Private Sub ManglishTextBox_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ManglishTextBox_TextChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ManglishTextBox.TextChanged
 
         ' MS records whether a rule in the current branch has already written to the display. The
         ' fallback rule at the end of a branch runs only when nothing more specific matched.

@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
@@ -2830,4 +2831,71 @@ Partial Class MainForm
         Me.PerformLayout()
 
     End Sub
+
+    Friend WithEvents Button171 As System.Windows.Forms.Button
+    Friend WithEvents Button170 As System.Windows.Forms.Button
+    Friend WithEvents Button169 As System.Windows.Forms.Button
+    Friend WithEvents Button168 As System.Windows.Forms.Button
+    Friend WithEvents Button167 As System.Windows.Forms.Button
+    Friend WithEvents Button166 As System.Windows.Forms.Button
+    Friend WithEvents Button165 As System.Windows.Forms.Button
+    Friend WithEvents Button164 As System.Windows.Forms.Button
+    Friend WithEvents Button163 As System.Windows.Forms.Button
+    Friend WithEvents Button162 As System.Windows.Forms.Button
+    Friend WithEvents Button161 As System.Windows.Forms.Button
+    Friend WithEvents Button160 As System.Windows.Forms.Button
+    Friend WithEvents Button159 As System.Windows.Forms.Button
+    Friend WithEvents Button158 As System.Windows.Forms.Button
+    Friend WithEvents Button157 As System.Windows.Forms.Button
+    Friend WithEvents Button156 As System.Windows.Forms.Button
+    Friend WithEvents Button155 As System.Windows.Forms.Button
+    Friend WithEvents Button154 As System.Windows.Forms.Button
+    Friend WithEvents Button153 As System.Windows.Forms.Button
+    Friend WithEvents Button152 As System.Windows.Forms.Button
+    Friend WithEvents Button151 As System.Windows.Forms.Button
+    Friend WithEvents Button150 As System.Windows.Forms.Button
+    Friend WithEvents Button149 As System.Windows.Forms.Button
+    Friend WithEvents Button148 As System.Windows.Forms.Button
+    Friend WithEvents Button147 As System.Windows.Forms.Button
+    Friend WithEvents Button146 As System.Windows.Forms.Button
+    Friend WithEvents Button145 As System.Windows.Forms.Button
+    Friend WithEvents Button144 As System.Windows.Forms.Button
+    Friend WithEvents Button67 As System.Windows.Forms.Button
+    Friend WithEvents Button66 As System.Windows.Forms.Button
+    Friend WithEvents Button65 As System.Windows.Forms.Button
+    Friend WithEvents Button64 As System.Windows.Forms.Button
+    Friend WithEvents Button63 As System.Windows.Forms.Button
+    Friend WithEvents Button62 As System.Windows.Forms.Button
+    Friend WithEvents Button61 As System.Windows.Forms.Button
+    Friend WithEvents Button60 As System.Windows.Forms.Button
+    Friend WithEvents Button59 As System.Windows.Forms.Button
+    Friend WithEvents Button58 As System.Windows.Forms.Button
+    Friend WithEvents Button57 As System.Windows.Forms.Button
+    Friend WithEvents Button56 As System.Windows.Forms.Button
+    Friend WithEvents Button55 As System.Windows.Forms.Button
+    Friend WithEvents Button54 As System.Windows.Forms.Button
+    Friend WithEvents Button53 As System.Windows.Forms.Button
+    Friend WithEvents Button52 As System.Windows.Forms.Button
+    Friend WithEvents Button51 As System.Windows.Forms.Button
+    Friend WithEvents Button50 As System.Windows.Forms.Button
+    Friend WithEvents Button49 As System.Windows.Forms.Button
+    Friend WithEvents Button48 As System.Windows.Forms.Button
+    Friend WithEvents Button47 As System.Windows.Forms.Button
+    Friend WithEvents Button46 As System.Windows.Forms.Button
+    Friend WithEvents Button45 As System.Windows.Forms.Button
+    Friend WithEvents Button44 As System.Windows.Forms.Button
+    Friend WithEvents Button43 As System.Windows.Forms.Button
+    Friend WithEvents Button42 As System.Windows.Forms.Button
+    Friend WithEvents Button41 As System.Windows.Forms.Button
+    Friend WithEvents Button40 As System.Windows.Forms.Button
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents Button38 As System.Windows.Forms.Button
+    Friend WithEvents Button37 As System.Windows.Forms.Button
+    Friend WithEvents Button36 As System.Windows.Forms.Button
+    Friend WithEvents Button35 As System.Windows.Forms.Button
+    Friend WithEvents Button34 As System.Windows.Forms.Button
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents Button32 As System.Windows.Forms.Button
+    Friend WithEvents Button31 As System.Windows.Forms.Button
+    Friend WithEvents Button30 As System.Windows.Forms.Button
 End Class

@@ -41,11 +41,10 @@ Partial Public Class MainForm
     Friend WithEvents CloseButton As System.Windows.Forms.Button
 
     ''' <summary>
-    ''' With no Handles clause, this runs only where AddHandler attaches it. A form's Click fires
-    ''' for clicks on the form's own surface, not on child controls, so clicking a grid button
-    ''' leaves the list open.
+    ''' A form's Click fires for clicks on the form's own surface, not on child controls, so
+    ''' clicking a grid button leaves the list open.
     ''' </summary>
-    Private Sub MainForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MainForm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
         ' Hiding the list keeps its items.
         SuggestionBox.Visible = False
     End Sub
