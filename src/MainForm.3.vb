@@ -285,19 +285,19 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button150.Click
-        NewCharacterAdd(DirectCast("ൈ", String), 2)
+        NewCharacterAdd(DirectCast("ൈ", String), 1)
     End Sub
 
     Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button151.Click
-        NewCharacterAdd(DirectCast("ൊ", String), 2)
+        NewCharacterAdd(DirectCast("ൊ", String), 1)
     End Sub
 
     Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button152.Click
-        NewCharacterAdd(DirectCast("ോ", String), 2)
+        NewCharacterAdd(DirectCast("ോ", String), 1)
     End Sub
 
     Private Sub Button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button153.Click
-        NewCharacterAdd(DirectCast("ൌ", String), 2)
+        NewCharacterAdd(DirectCast("ൌ", String), 1)
     End Sub
 
     Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button154.Click
@@ -368,10 +368,9 @@ Partial Public Class MainForm
         If Len(Trim(EditorTextBox.Text)) > 0 And _SS > 0 Then
             ' Mid is 1-based. The first slice keeps characters 1 to _SS-1 and the second resumes
             ' at _SS+1, so character _SS is skipped, and that is the one just left of the caret.
-            ' Example: "abc" with the caret at 2 gives "a" & "c" = "ac". The text is trimmed
-            ' before slicing, so leading and trailing spaces are dropped along with the deleted
-            ' character. A length past the end is accepted by Mid, which just returns the rest.
-            EditorTextBox.Text = Mid(Trim(EditorTextBox.Text), 1, _SS - 1) & Mid(Trim(EditorTextBox.Text), _SS + 1, Len(Trim(EditorTextBox.Text)))
+            ' Example: "abc" with the caret at 2 gives "a" & "c" = "ac". A length past the end is
+            ' accepted by Mid, which just returns the rest.
+            EditorTextBox.Text = Mid(EditorTextBox.Text, 1, _SS - 1) & Mid(EditorTextBox.Text, _SS + 1, Len(EditorTextBox.Text))
             ' Assigning Text sends the caret to the start, so it is put back one place left of
             ' where it was. With _SS = 1 the new position would be 0, which assigning Text already
             ' gives, so nothing is set.
@@ -392,8 +391,7 @@ Partial Public Class MainForm
         Dim _SS As Single = EditorTextBox.SelectionStart
         ' Mid(text, 1, _SS) is everything before the caret, and Mid(text, _SS + 1, ...) is
         ' everything from the caret on. With _SS = 0 the first part is empty and the break goes at
-        ' the very start. Unlike the delete key, the text is not trimmed here, so surrounding
-        ' spaces stay.
+        ' the very start. The text is not trimmed, so surrounding spaces stay.
         EditorTextBox.Text = Mid(EditorTextBox.Text, 1, _SS) & vbNewLine & Mid(EditorTextBox.Text, _SS + 1, Len(EditorTextBox.Text))
         ' Adding 2 steps over both CR and LF; adding 1 would leave the caret between them.
         ' Example: "abc" with the caret at 2 becomes "ab", CR, LF, "c", and the caret lands at 4,
@@ -518,7 +516,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub Button27_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button27.MouseMove
-        ZoomView.Text = "൹"
+        ZoomView.Text = "ഌ"
     End Sub
 
     Private Sub Button28_MouseMove(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.MouseMove

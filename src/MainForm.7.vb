@@ -31,9 +31,10 @@ Partial Public Class MainForm
             End If
             temp = temp - 1
         Loop
-        ' S1 ends one character past the space here. Trimming it keeps the text through the space,
-        ' so "ab cd" becomes "ab " and "cd" is replaced.
-        If temp > 1 Then
+        ' S1 ends one character past the space here, even when the space is the first character.
+        ' Trimming it keeps the text through the space, so "ab cd" becomes "ab " and "cd" is
+        ' replaced. With no space S1 is already empty.
+        If Len(S1) > 0 Then
             S1 = Mid(S1, 1, Len(S1) - 1)
         End If
         EditorTextBox.Text = S1 & Trim(SuggestionBox.Text) & S2

@@ -155,7 +155,7 @@ Partial Public Class MainForm
                 End If
                 If Q > 2 Then
                     If Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(MST), Q - 1, 1) = "a" Then
-                        ManglishDispay.Text = ManglishDispay.Text & Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(ManglishDispay.Text), 1, Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(ManglishDispay.Text)) - 1) & "ൈ"
+                        ManglishDispay.Text = ManglishDispay.Text & "ൈ"
                         MS = 1
                     End If
                 End If
@@ -181,7 +181,7 @@ Partial Public Class MainForm
                         MS = 1
                     End If
                 End If
-                If Q > 1 Then
+                If Q > 2 Then
                     If Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(MST), Q - 1, 1) = "o" Then
                         ManglishDispay.Text = Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(ManglishDispay.Text), 1, Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(ManglishDispay.Text)) - 1) & "ൂ"
                         MS = 1
