@@ -53,4 +53,33 @@ Friend Module Ui
     Sub Raise(control As Control, onMethod As String, args As EventArgs)
         GetType(Control).GetMethod(onMethod, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(control, New Object() {args})
     End Sub
+
+    ''' <summary>
+    ''' While it lives, clicks the button with the given text on each message box that opens, as
+    ''' the user answers it, and counts the boxes it answered.
+    ''' </summary>
+    Friend Class MessageBoxAnswer
+        Implements IDisposable
+        Private ReadOnly Ticker As New System.Windows.Forms.Timer With {.Interval = 50}
+        Public Answered As Integer
+
+        Sub New(buttonText As String)
+            AddHandler Ticker.Tick, Sub()
+                                        For Each open As Form In Application.OpenForms
+                                            For Each button In open.Controls.OfType(Of Button)()
+                                                If button.Text.Replace("&", "") = buttonText Then
+                                                    Answered += 1
+                                                    button.PerformClick()
+                                                    Return
+                                                End If
+                                            Next
+                                        Next
+                                    End Sub
+            Ticker.Start()
+        End Sub
+
+        Sub Dispose() Implements IDisposable.Dispose
+            Ticker.Dispose()
+        End Sub
+    End Class
 End Module
