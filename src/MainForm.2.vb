@@ -488,7 +488,11 @@ Partial Public Class MainForm
                 Else
                     SuggestionBox.Visible = False
                 End If
+            Else
+                SuggestionBox.Visible = False
             End If
+        Else
+            SuggestionBox.Visible = False
         End If
         ' If the first suggestion is exactly the typed word, there is nothing to complete, so the
         ' box is hidden.

@@ -1331,7 +1331,7 @@ Partial Public Class MainForm
             .Height = fButtonHeight
             .Visible = True
         End With
-        iStartX = Button170.Left + Button70.Width + iX
+        iStartX = Button170.Left + Button170.Width + iX
         ' Button171 is sized as one key and is always left hidden by this method.
         With Button171
             .Left = iStartX + iX

@@ -1638,7 +1638,7 @@ Partial Public Class MainForm
             .Height = ZZ2
         End With
 
-        XPos = Button170.Left + Button70.Width + CX
+        XPos = Button170.Left + Button170.Width + CX
 
         With Button171
             .Left = XPos + CX

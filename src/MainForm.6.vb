@@ -52,16 +52,16 @@ Partial Public Class MainForm
 
             Case "Help"
                 If My.Computer.Network.IsAvailable Then
-                    Process.Start("Http://www.keypad-site.example/Help.aspx")
                     On Error GoTo 10
+                    Process.Start("Http://www.keypad-site.example/Help.aspx")
                 Else
                     MsgBox("Internet Connection Required !", MsgBoxStyle.OkOnly, "No Internet Connection?")
                 End If
 
             Case "About"
                 If My.Computer.Network.IsAvailable Then
-                    Process.Start("Http://www.keypad-site.example/About.aspx")
                     On Error GoTo 10
+                    Process.Start("Http://www.keypad-site.example/About.aspx")
                 Else
                     MsgBox("Internet Connection Required !", MsgBoxStyle.OkOnly, "No Internet Connection?")
                 End If

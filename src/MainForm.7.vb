@@ -33,8 +33,9 @@ Partial Public Class MainForm
         Loop
         ' S1 ends one character past the space here, even when the space is the first character.
         ' Trimming it keeps the text through the space, so "ab cd" becomes "ab " and "cd" is
-        ' replaced. With no space S1 is already empty.
-        If Len(S1) > 0 Then
+        ' replaced. With no space S1 is already empty, and with the space right before the caret
+        ' S1 ends at it and nothing is replaced.
+        If Len(S1) > temp Then
             S1 = Mid(S1, 1, Len(S1) - 1)
         End If
         EditorTextBox.Text = S1 & Trim(SuggestionBox.Text) & S2

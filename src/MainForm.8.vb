@@ -54,8 +54,9 @@ Partial Public Class MainForm
                     End If
                 End If
                 ' "ia" turns the vowel sign of "i" into the y-conjunct sign. For "kia" the display
-                ' goes ക, then കി; then the final ി is cut and ്യ added, giving ക്യ.
-                If Q > 1 Then
+                ' goes ക, then കി; then the final ി is cut and ്യ added, giving ക്യ. At the start
+                ' the "i" wrote the letter ഇ, which stays.
+                If Q > 2 Then
                     If Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(MST), Q - 1, 1) = "i" Then
                         ManglishDispay.Text = Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(ManglishDispay.Text), 1, Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(ManglishDispay.Text)) - 1) & "്യ"
                         MS = 1
@@ -365,12 +366,12 @@ Partial Public Class MainForm
                         End If
                     End If
                 End If
-                ' For "dhh" the display is ദ at this point, only one unit. The Else branch
-                ' therefore sets the whole display to ദ്ധ.
+                ' For "dhh" the display ends in the ദ that "dh" wrote, and that one unit is cut.
+                ' With ദ alone the Else branch sets the whole display to ദ്ധ.
                 If Q > 2 Then
                     If Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(MST), Q - 1, 1) = "h" And Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(MST), Q - 2, 1) = "d" Then
                         If Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(ManglishDispay.Text)) > 1 Then
-                            ManglishDispay.Text = Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(ManglishDispay.Text), 1, Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(ManglishDispay.Text)) - 2) & "ദ്ധ"
+                            ManglishDispay.Text = Microsoft.VisualBasic.Mid(Microsoft.VisualBasic.Trim(ManglishDispay.Text), 1, Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(ManglishDispay.Text)) - 1) & "ദ്ധ"
                             MS = 1
                         Else
                             ManglishDispay.Text = "ദ്ധ"

@@ -17,7 +17,7 @@ Public Class ManglishTests
         Dim words(,) As String = {
             {"kee", "കീ"}, {"koo", "കൂ"}, {"ee", "ഈ"}, {"oo", "ഊ"}, {"kakai", "കകൈ"},
             {"amma", "അമ്മ"}, {"kku", "ക്കു"}, {"thatha", "തത"}, {"kh", "ഖ"}, {"nnh", "ണ്ണ"},
-            {"chh", "ച്ച"}, {"ksh", "ക്ഷ"}}
+            {"chh", "ച്ച"}, {"ksh", "ക്ഷ"}, {"kadhh", "കദ്ധ"}}
         Ui.Run(Sub(form)
                    For i As Integer = 0 To words.GetLength(0) - 1
                        form.ManglishTextBox.Text = words(i, 0)

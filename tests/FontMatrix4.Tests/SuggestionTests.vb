@@ -38,11 +38,19 @@ Public Class SuggestionTests
                    Assert.True(form.SuggestionBox.Visible)
                    form.Button69.PerformClick()
                    Assert.False(form.SuggestionBox.Visible)
+
+                   form.Button163.PerformClick()
+                   form.Button34.PerformClick()
+                   form.Button138.PerformClick()
+                   Assert.True(form.SuggestionBox.Visible)
+                   form.EditorTextBox.SelectedText = " "
+                   form.Button34.PerformClick()
+                   Assert.False(form.SuggestionBox.Visible)
                End Sub)
     End Sub
 
     <Fact>
-    Sub CompletingTheFirstWordAfterALeadingSpaceKeepsTheSpace()
+    Sub CompletingAWordKeepsTheSpaceBeforeIt()
         Ui.Run(Sub(form)
                    form.Button163.PerformClick()
                    form.Button34.PerformClick()
@@ -50,6 +58,14 @@ Public Class SuggestionTests
                    form.SuggestionBox.SelectedIndex = 0
                    Ui.Raise(form.SuggestionBox, "OnClick", EventArgs.Empty)
                    Assert.Equal(" കുട", form.EditorTextBox.Text)
+
+                   form.Button163.PerformClick()
+                   form.Button34.PerformClick()
+                   form.Button138.PerformClick()
+                   form.EditorTextBox.SelectedText = " "
+                   form.SuggestionBox.SelectedIndex = 0
+                   Ui.Raise(form.SuggestionBox, "OnClick", EventArgs.Empty)
+                   Assert.Equal(" കുട കു കുട", form.EditorTextBox.Text)
                End Sub)
     End Sub
 End Class
