@@ -2,8 +2,8 @@ Partial Public Class MainForm
     Inherits System.Windows.Forms.Form
 
     Private Sub MenuButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles MenuButton.Click
-        ' The sunken border marks the button as pressed while the menu list is open. MouseMove and
-        ' MouseUp put the single border back.
+        ' The sunken border marks the press, as on the other hover buttons. MouseUp, which follows
+        ' Click, and MouseMove put the single border back.
         MenuButton.BorderStyle = BorderStyle.Fixed3D
         MenuListBox.Visible = True
     End Sub
