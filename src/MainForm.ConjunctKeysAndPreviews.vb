@@ -5,336 +5,336 @@ Partial Public Class MainForm
         ' The count passed with each string equals its length in UTF-16 code units. ത്ത is
         ' consonant, virama, consonant, so 3. The keys below follow the same pattern: a
         ' two-consonant conjunct passes 3, and a lone sign or chillu passes 1.
-        NewCharacterAdd(DirectCast("ത്ത", String), 3)
+        NewCharacterAdd("ത്ത", 3)
     End Sub
 
     Private Sub Button84_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button84.Click
-        NewCharacterAdd(DirectCast("ത്ഥ", String), 3)
+        NewCharacterAdd("ത്ഥ", 3)
     End Sub
 
     Private Sub Button85_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button85.Click
-        NewCharacterAdd(DirectCast("ദ്ദ", String), 3)
+        NewCharacterAdd("ദ്ദ", 3)
     End Sub
 
     Private Sub Button86_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button86.Click
-        NewCharacterAdd(DirectCast("ദ്ധ", String), 3)
+        NewCharacterAdd("ദ്ധ", 3)
     End Sub
 
     Private Sub Button87_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button87.Click
         ' ൻ is a single chillu code point, so it passes 1, not the 3 of a virama-joined pair.
-        NewCharacterAdd(DirectCast("ൻ", String), 1)
+        NewCharacterAdd("ൻ", 1)
     End Sub
 
     Private Sub Button88_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button88.Click
-        NewCharacterAdd(DirectCast("ന്ത", String), 3)
+        NewCharacterAdd("ന്ത", 3)
     End Sub
 
     Private Sub Button89_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button89.Click
-        NewCharacterAdd(DirectCast("ന്ദ", String), 3)
+        NewCharacterAdd("ന്ദ", 3)
     End Sub
 
     Private Sub Button90_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button90.Click
-        NewCharacterAdd(DirectCast("ന്ന", String), 3)
+        NewCharacterAdd("ന്ന", 3)
     End Sub
 
     Private Sub Button91_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button91.Click
-        NewCharacterAdd(DirectCast("ന്മ", String), 3)
+        NewCharacterAdd("ന്മ", 3)
     End Sub
 
     Private Sub Button92_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button92.Click
-        NewCharacterAdd(DirectCast("പ്പ", String), 3)
+        NewCharacterAdd("പ്പ", 3)
     End Sub
 
     Private Sub Button93_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button93.Click
-        NewCharacterAdd(DirectCast("പ്ല", String), 3)
+        NewCharacterAdd("പ്ല", 3)
     End Sub
 
     Private Sub Button94_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button94.Click
-        NewCharacterAdd(DirectCast("ബ്ബ", String), 3)
+        NewCharacterAdd("ബ്ബ", 3)
     End Sub
 
     Private Sub Button95_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button95.Click
-        NewCharacterAdd(DirectCast("ബ്ല", String), 3)
+        NewCharacterAdd("ബ്ല", 3)
     End Sub
 
     Private Sub Button96_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button96.Click
-        NewCharacterAdd(DirectCast("മ്പ", String), 3)
+        NewCharacterAdd("മ്പ", 3)
     End Sub
 
     Private Sub Button97_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button97.Click
-        NewCharacterAdd(DirectCast("മ്മ", String), 3)
+        NewCharacterAdd("മ്മ", 3)
     End Sub
 
     Private Sub Button98_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button98.Click
-        NewCharacterAdd(DirectCast("മ്ല", String), 3)
+        NewCharacterAdd("മ്ല", 3)
     End Sub
 
     Private Sub Button99_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button99.Click
-        NewCharacterAdd(DirectCast("യ്യ", String), 3)
+        NewCharacterAdd("യ്യ", 3)
     End Sub
 
     Private Sub Button100_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button100.Click
         ' ൪ is the Malayalam digit four, one code unit, so 1.
-        NewCharacterAdd(DirectCast("൪", String), 1)
+        NewCharacterAdd("൪", 1)
     End Sub
 
     Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button101.Click
-        NewCharacterAdd(DirectCast("ൽ", String), 1)
+        NewCharacterAdd("ൽ", 1)
     End Sub
 
     Private Sub Button102_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button102.Click
-        NewCharacterAdd(DirectCast("ല്ല", String), 3)
+        NewCharacterAdd("ല്ല", 3)
     End Sub
 
     Private Sub Button103_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button103.Click
-        NewCharacterAdd(DirectCast("ൾ", String), 1)
+        NewCharacterAdd("ൾ", 1)
     End Sub
 
     Private Sub Button104_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button104.Click
-        NewCharacterAdd(DirectCast("ള്ള", String), 3)
+        NewCharacterAdd("ള്ള", 3)
     End Sub
 
     Private Sub Button105_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button105.Click
-        NewCharacterAdd(DirectCast("വ്വ", String), 3)
+        NewCharacterAdd("വ്വ", 3)
     End Sub
 
     Private Sub Button106_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button106.Click
-        NewCharacterAdd(DirectCast("ശ്ല", String), 3)
+        NewCharacterAdd("ശ്ല", 3)
     End Sub
 
     Private Sub Button107_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button107.Click
-        NewCharacterAdd(DirectCast("ശ്ശ", String), 3)
+        NewCharacterAdd("ശ്ശ", 3)
     End Sub
 
     Private Sub Button108_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button108.Click
-        NewCharacterAdd(DirectCast("സ്ല", String), 3)
+        NewCharacterAdd("സ്ല", 3)
     End Sub
 
     Private Sub Button109_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button109.Click
-        NewCharacterAdd(DirectCast("സ്സ", String), 3)
+        NewCharacterAdd("സ്സ", 3)
     End Sub
 
     Private Sub Button110_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button110.Click
-        NewCharacterAdd(DirectCast("ഹ്ല", String), 3)
+        NewCharacterAdd("ഹ്ല", 3)
     End Sub
 
     Private Sub Button111_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button111.Click
         ' സ്റ്റ chains three consonants with two viramas between them. That is five code units, so
         ' 5.
-        NewCharacterAdd(DirectCast("സ്റ്റ", String), 5)
+        NewCharacterAdd("സ്റ്റ", 5)
     End Sub
 
     Private Sub Button112_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
-        NewCharacterAdd(DirectCast("ഡ്ഡ", String), 3)
+        NewCharacterAdd("ഡ്ഡ", 3)
     End Sub
 
     Private Sub Button113_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button113.Click
-        NewCharacterAdd(DirectCast("ബ്ധ", String), 3)
+        NewCharacterAdd("ബ്ധ", 3)
     End Sub
 
     Private Sub Button114_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button114.Click
-        NewCharacterAdd(DirectCast("ബ്ദ", String), 3)
+        NewCharacterAdd("ബ്ദ", 3)
     End Sub
 
     Private Sub Button115_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button115.Click
-        NewCharacterAdd(DirectCast("ച്ഛ", String), 3)
+        NewCharacterAdd("ച്ഛ", 3)
     End Sub
 
     Private Sub Button116_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button116.Click
-        NewCharacterAdd(DirectCast("ഹ്മ", String), 3)
+        NewCharacterAdd("ഹ്മ", 3)
     End Sub
 
     Private Sub Button117_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button117.Click
-        NewCharacterAdd(DirectCast("ഹ്ന", String), 3)
+        NewCharacterAdd("ഹ്ന", 3)
     End Sub
 
     Private Sub Button118_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button118.Click
-        NewCharacterAdd(DirectCast("ന്ധ", String), 3)
+        NewCharacterAdd("ന്ധ", 3)
     End Sub
 
     Private Sub Button119_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button119.Click
-        NewCharacterAdd(DirectCast("ത്സ", String), 3)
+        NewCharacterAdd("ത്സ", 3)
     End Sub
 
     Private Sub Button120_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button120.Click
-        NewCharacterAdd(DirectCast("ജ്ജ", String), 3)
+        NewCharacterAdd("ജ്ജ", 3)
     End Sub
 
     Private Sub Button121_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button121.Click
-        NewCharacterAdd(DirectCast("ണ്മ", String), 3)
+        NewCharacterAdd("ണ്മ", 3)
     End Sub
 
     Private Sub Button122_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button122.Click
-        NewCharacterAdd(DirectCast("സ്ഥ", String), 3)
+        NewCharacterAdd("സ്ഥ", 3)
     End Sub
 
     Private Sub Button123_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button123.Click
-        NewCharacterAdd(DirectCast("ന്ഥ", String), 3)
+        NewCharacterAdd("ന്ഥ", 3)
     End Sub
 
     Private Sub Button124_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button124.Click
-        NewCharacterAdd(DirectCast("ജ്ഞ", String), 3)
+        NewCharacterAdd("ജ്ഞ", 3)
     End Sub
 
     Private Sub Button125_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button125.Click
-        NewCharacterAdd(DirectCast("ത്ഭ", String), 3)
+        NewCharacterAdd("ത്ഭ", 3)
     End Sub
 
     Private Sub Button126_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button126.Click
-        NewCharacterAdd(DirectCast("ഗ്മ", String), 3)
+        NewCharacterAdd("ഗ്മ", 3)
     End Sub
 
     Private Sub Button127_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button127.Click
-        NewCharacterAdd(DirectCast("ശ്ച", String), 3)
+        NewCharacterAdd("ശ്ച", 3)
     End Sub
 
     Private Sub Button128_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button128.Click
-        NewCharacterAdd(DirectCast("ണ്ഡ", String), 3)
+        NewCharacterAdd("ണ്ഡ", 3)
     End Sub
 
     Private Sub Button129_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button129.Click
-        NewCharacterAdd(DirectCast("ത്മ", String), 3)
+        NewCharacterAdd("ത്മ", 3)
     End Sub
 
     Private Sub Button130_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button130.Click
-        NewCharacterAdd(DirectCast("ക്ത", String), 3)
+        NewCharacterAdd("ക്ത", 3)
     End Sub
 
     Private Sub Button131_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button131.Click
-        NewCharacterAdd(DirectCast("ഗ്ന", String), 3)
+        NewCharacterAdd("ഗ്ന", 3)
     End Sub
 
     Private Sub Button132_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button132.Click
         ' ൻറ is the chillu ൻ followed directly by റ, with no virama between them. That is two code
         ' units, so 2.
-        NewCharacterAdd(DirectCast("ൻറ", String), 2)
+        NewCharacterAdd("ൻറ", 2)
     End Sub
 
     Private Sub Button133_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button133.Click
-        NewCharacterAdd(DirectCast("ഷ്ട", String), 3)
+        NewCharacterAdd("ഷ്ട", 3)
     End Sub
 
     Private Sub Button134_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button134.Click
-        NewCharacterAdd(DirectCast("റ്റ", String), 3)
+        NewCharacterAdd("റ്റ", 3)
     End Sub
 
     Private Sub Button135_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button135.Click
         ' Vowel signs from here on carry no consonant of their own. Each is one code unit placed
         ' after whatever precedes the caret, so 1.
-        NewCharacterAdd(DirectCast("ാ", String), 1)
+        NewCharacterAdd("ാ", 1)
     End Sub
 
     Private Sub Button136_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button136.Click
-        NewCharacterAdd(DirectCast("ി", String), 1)
+        NewCharacterAdd("ി", 1)
     End Sub
 
     Private Sub Button137_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button137.Click
-        NewCharacterAdd(DirectCast("ീ", String), 1)
+        NewCharacterAdd("ീ", 1)
     End Sub
 
     Private Sub Button138_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button138.Click
-        NewCharacterAdd(DirectCast("ു", String), 1)
+        NewCharacterAdd("ു", 1)
     End Sub
 
     Private Sub Button139_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button139.Click
-        NewCharacterAdd(DirectCast("ൂ", String), 1)
+        NewCharacterAdd("ൂ", 1)
     End Sub
 
     Private Sub Button140_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button140.Click
-        NewCharacterAdd(DirectCast("ൃ", String), 1)
+        NewCharacterAdd("ൃ", 1)
     End Sub
 
     Private Sub Button141_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button141.Click
-        NewCharacterAdd(DirectCast("െ", String), 1)
+        NewCharacterAdd("െ", 1)
     End Sub
 
     Private Sub Button142_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button142.Click
-        NewCharacterAdd(DirectCast("േ", String), 1)
+        NewCharacterAdd("േ", 1)
     End Sub
 
     Private Sub Button143_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button143.Click
-        NewCharacterAdd(DirectCast("ൗ", String), 1)
+        NewCharacterAdd("ൗ", 1)
     End Sub
 
     Private Sub Button144_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button144.Click
         ' The virama on its own. Inserted after a consonant, it lets that consonant join with the
         ' next one typed.
-        NewCharacterAdd(DirectCast("്", String), 1)
+        NewCharacterAdd("്", 1)
     End Sub
 
     Private Sub Button145_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button145.Click
-        NewCharacterAdd(DirectCast("ം", String), 1)
+        NewCharacterAdd("ം", 1)
     End Sub
 
     Private Sub Button146_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button146.Click
-        NewCharacterAdd(DirectCast("ഃ", String), 1)
+        NewCharacterAdd("ഃ", 1)
     End Sub
 
     Private Sub Button147_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button147.Click
         ' Virama plus യ is two units, so 2. Placed after a consonant, it forms that consonant's
         ' ya-sign conjunct.
-        NewCharacterAdd(DirectCast("്യ", String), 2)
+        NewCharacterAdd("്യ", 2)
     End Sub
 
     Private Sub Button148_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button148.Click
-        NewCharacterAdd(DirectCast("്വ", String), 2)
+        NewCharacterAdd("്വ", 2)
     End Sub
 
     Private Sub Button149_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button149.Click
-        NewCharacterAdd(DirectCast("്ര", String), 2)
+        NewCharacterAdd("്ര", 2)
     End Sub
 
     Private Sub Button150_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button150.Click
-        NewCharacterAdd(DirectCast("ൈ", String), 1)
+        NewCharacterAdd("ൈ", 1)
     End Sub
 
     Private Sub Button151_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button151.Click
-        NewCharacterAdd(DirectCast("ൊ", String), 1)
+        NewCharacterAdd("ൊ", 1)
     End Sub
 
     Private Sub Button152_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button152.Click
-        NewCharacterAdd(DirectCast("ോ", String), 1)
+        NewCharacterAdd("ോ", 1)
     End Sub
 
     Private Sub Button153_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button153.Click
-        NewCharacterAdd(DirectCast("ൌ", String), 1)
+        NewCharacterAdd("ൌ", 1)
     End Sub
 
     Private Sub Button154_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button154.Click
         ' Single-code-point symbols, each passed with 1.
-        NewCharacterAdd(DirectCast("൰", String), 1)
+        NewCharacterAdd("൰", 1)
     End Sub
 
     Private Sub Button155_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button155.Click
-        NewCharacterAdd(DirectCast("൱", String), 1)
+        NewCharacterAdd("൱", 1)
     End Sub
 
     Private Sub Button156_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button156.Click
-        NewCharacterAdd(DirectCast("൲", String), 1)
+        NewCharacterAdd("൲", 1)
     End Sub
 
     Private Sub Button157_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button157.Click
-        NewCharacterAdd(DirectCast("൳", String), 1)
+        NewCharacterAdd("൳", 1)
     End Sub
 
     Private Sub Button158_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button158.Click
-        NewCharacterAdd(DirectCast("൴", String), 1)
+        NewCharacterAdd("൴", 1)
     End Sub
 
     Private Sub Button159_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button159.Click
-        NewCharacterAdd(DirectCast("൵", String), 1)
+        NewCharacterAdd("൵", 1)
     End Sub
 
     Private Sub Button160_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button160.Click
-        NewCharacterAdd(DirectCast("൹", String), 1)
+        NewCharacterAdd("൹", 1)
     End Sub
 
     Private Sub Button161_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button161.Click
-        NewCharacterAdd(DirectCast("ഽ", String), 1)
+        NewCharacterAdd("ഽ", 1)
     End Sub
 
     Private Sub Button162_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button162.Click
-        NewCharacterAdd(DirectCast("ൡ", String), 1)
+        NewCharacterAdd("ൡ", 1)
     End Sub
 
     Private Sub Button163_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button163.Click
@@ -342,13 +342,13 @@ Partial Public Class MainForm
         ' ണ്ട does the same.
         SuggestionBox.Visible = False
         ' A space is one code unit, hence 1.
-        NewCharacterAdd(DirectCast(" ", String), 1)
+        NewCharacterAdd(" ", 1)
     End Sub
 
     Private Sub Button164_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button164.Click
         ' The suggestion list is hidden here as well, before the conjunct is inserted.
         SuggestionBox.Visible = False
-        NewCharacterAdd(DirectCast("ണ്ട", String), 3)
+        NewCharacterAdd("ണ്ട", 3)
     End Sub
 
     ''' <summary>
