@@ -9,11 +9,11 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub NormalKeyPad(ByVal ScreenX As Single, ByVal ScreenY As Single)
 
-        ' X1 and X2 are whole-pixel fractions of the screen width: 89% of it across and 24.5% of
-        ' it for the height of eight keys. For ScreenX = 1920, X1 = Int(1708.8) = 1708 and X2 =
-        ' Int(470.4) = 470.
-        Dim X1 As Single = Int(ScreenX * 0.89)
-        Dim X2 As Single = Int(ScreenX * 0.245)
+        ' GridWidth and GridHeight are whole-pixel fractions of the screen width: 89% of it across
+        ' and 24.5% of it for the height of eight keys. For ScreenX = 1920, GridWidth =
+        ' Int(1708.8) = 1708 and GridHeight = Int(470.4) = 470.
+        Dim GridWidth As Single = Int(ScreenX * 0.89)
+        Dim GridHeight As Single = Int(ScreenX * 0.245)
         ' CX and CY stay 0 in this method. CX is added once when XPos advances and again when Left
         ' is set, so a nonzero CX would open a gap of twice its value between neighbouring keys.
         ' CY is added to each Top only once.
@@ -26,22 +26,22 @@ Partial Public Class MainForm
         ' ScreenX, so a change in screen height moves the grid without resizing the keys. For
         ' ScreenY = 1080 this gives Int(443.88) = 443.
         Dim YPos As Single = Int(ScreenY * 0.411)
-        Dim ZZ1 As Single
-        Dim ZZ2 As Single
+        Dim KeyWidth As Single
+        Dim KeyHeight As Single
 
-        ' Nineteen keys fill X1 across and eight key heights fill X2. For ScreenX = 1920: ZZ1 =
-        ' Int(1708 / 19) = 89 and ZZ2 = Int(470 / 8) = 58. A full row is then 19 * 89 = 1691
-        ' pixels, and the truncation can leave up to 18 pixels of X1 unused.
-        ZZ1 = Int(X1 / 19)
-        ZZ2 = Int(X2 / 8)
+        ' Nineteen keys fill GridWidth across and eight key heights fill GridHeight. For ScreenX =
+        ' 1920: KeyWidth = Int(1708 / 19) = 89 and KeyHeight = Int(470 / 8) = 58. A full row is then
+        ' 19 * 89 = 1691 pixels, and the truncation can leave up to 18 pixels of GridWidth unused.
+        KeyWidth = Int(GridWidth / 19)
+        KeyHeight = Int(GridHeight / 8)
 
         ' Left, Top, Width and Height are Integer properties. The Single values are already whole
         ' because of Int, so no rounding happens on assignment.
         With Button1
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             ' Row 0 (Button1 to Button19) is hidden on every call but is still laid out.
             ' Button1.Left anchors the start of every later row, and Button1.Height sets where row
             ' 1 begins.
@@ -56,8 +56,8 @@ Partial Public Class MainForm
         With Button2
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -66,8 +66,8 @@ Partial Public Class MainForm
         With Button3
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -76,8 +76,8 @@ Partial Public Class MainForm
         With Button4
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -86,8 +86,8 @@ Partial Public Class MainForm
         With Button5
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -96,8 +96,8 @@ Partial Public Class MainForm
         With Button6
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -106,8 +106,8 @@ Partial Public Class MainForm
         With Button7
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -116,8 +116,8 @@ Partial Public Class MainForm
         With Button8
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -126,8 +126,8 @@ Partial Public Class MainForm
         With Button9
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -136,8 +136,8 @@ Partial Public Class MainForm
         With Button10
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -146,8 +146,8 @@ Partial Public Class MainForm
         With Button11
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -156,8 +156,8 @@ Partial Public Class MainForm
         With Button12
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -166,8 +166,8 @@ Partial Public Class MainForm
         With Button13
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -176,8 +176,8 @@ Partial Public Class MainForm
         With Button14
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -186,8 +186,8 @@ Partial Public Class MainForm
         With Button15
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -196,8 +196,8 @@ Partial Public Class MainForm
         With Button16
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -206,8 +206,8 @@ Partial Public Class MainForm
         With Button17
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -216,8 +216,8 @@ Partial Public Class MainForm
         With Button18
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -226,21 +226,21 @@ Partial Public Class MainForm
         With Button19
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
         '1
         XPos = Button1.Left
         ' The hidden row 0 still takes up one key height, so the first visible row starts at YPos
-        ' + ZZ2. For the 1920 by 1080 example that is 443 + 58 = 501.
+        ' + KeyHeight. For the 1920 by 1080 example that is 443 + 58 = 501.
         YPos = YPos + Button1.Height
 
         With Button20
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button20.Left + Button20.Width + CX
@@ -248,8 +248,8 @@ Partial Public Class MainForm
         With Button21
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button21.Left + Button21.Width + CX
@@ -257,8 +257,8 @@ Partial Public Class MainForm
         With Button22
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button22.Left + Button22.Width + CX
@@ -266,8 +266,8 @@ Partial Public Class MainForm
         With Button23
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button23.Left + Button23.Width + CX
@@ -275,8 +275,8 @@ Partial Public Class MainForm
         With Button24
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button24.Left + Button24.Width + CX
@@ -284,8 +284,8 @@ Partial Public Class MainForm
         With Button25
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button25.Left + Button25.Width + CX
@@ -293,8 +293,8 @@ Partial Public Class MainForm
         With Button26
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button26.Left + Button26.Width + CX
@@ -303,8 +303,8 @@ Partial Public Class MainForm
         With Button27
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -313,8 +313,8 @@ Partial Public Class MainForm
         With Button28
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button28.Left + Button28.Width + CX
@@ -322,8 +322,8 @@ Partial Public Class MainForm
         With Button29
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button29.Left + Button29.Width + CX
@@ -331,8 +331,8 @@ Partial Public Class MainForm
         With Button30
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button30.Left + Button30.Width + CX
@@ -340,8 +340,8 @@ Partial Public Class MainForm
         With Button31
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button31.Left + Button31.Width + CX
@@ -349,8 +349,8 @@ Partial Public Class MainForm
         With Button32
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button32.Left + Button32.Width + CX
@@ -358,8 +358,8 @@ Partial Public Class MainForm
         With Button33
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button33.Left + Button33.Width + CX
@@ -367,8 +367,8 @@ Partial Public Class MainForm
         With Button34
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button34.Left + Button34.Width + CX
@@ -376,8 +376,8 @@ Partial Public Class MainForm
         With Button35
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button35.Left + Button35.Width + CX
@@ -385,8 +385,8 @@ Partial Public Class MainForm
         With Button36
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button36.Left + Button36.Width + CX
@@ -394,8 +394,8 @@ Partial Public Class MainForm
         With Button37
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button37.Left + Button37.Width + CX
@@ -403,8 +403,8 @@ Partial Public Class MainForm
         With Button38
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button38.Left + Button38.Width + CX
@@ -412,8 +412,8 @@ Partial Public Class MainForm
         With Button39
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
         '2
         XPos = Button1.Left
@@ -427,8 +427,8 @@ Partial Public Class MainForm
         With Button40
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button40.Left + Button40.Width + CX
@@ -436,8 +436,8 @@ Partial Public Class MainForm
         With Button41
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button41.Left + Button41.Width + CX
@@ -445,8 +445,8 @@ Partial Public Class MainForm
         With Button42
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button42.Left + Button42.Width + CX
@@ -454,8 +454,8 @@ Partial Public Class MainForm
         With Button43
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button43.Left + Button43.Width + CX
@@ -463,8 +463,8 @@ Partial Public Class MainForm
         With Button44
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button44.Left + Button44.Width + CX
@@ -472,8 +472,8 @@ Partial Public Class MainForm
         With Button45
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button45.Left + Button45.Width + CX
@@ -481,8 +481,8 @@ Partial Public Class MainForm
         With Button46
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button46.Left + Button46.Width + CX
@@ -490,8 +490,8 @@ Partial Public Class MainForm
         With Button47
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button47.Left + Button47.Width + CX
@@ -499,8 +499,8 @@ Partial Public Class MainForm
         With Button48
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button48.Left + Button48.Width + CX
@@ -508,8 +508,8 @@ Partial Public Class MainForm
         With Button49
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button49.Left + Button49.Width + CX
@@ -517,8 +517,8 @@ Partial Public Class MainForm
         With Button50
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button50.Left + Button50.Width + CX
@@ -526,8 +526,8 @@ Partial Public Class MainForm
         With Button51
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button51.Left + Button51.Width + CX
@@ -535,8 +535,8 @@ Partial Public Class MainForm
         With Button52
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button52.Left + Button52.Width + CX
@@ -544,8 +544,8 @@ Partial Public Class MainForm
         With Button53
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button53.Left + Button53.Width + CX
@@ -553,8 +553,8 @@ Partial Public Class MainForm
         With Button54
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button54.Left + Button54.Width + CX
@@ -562,8 +562,8 @@ Partial Public Class MainForm
         With Button55
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button55.Left + Button55.Width + CX
@@ -571,8 +571,8 @@ Partial Public Class MainForm
         With Button56
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button56.Left + Button56.Width + CX
@@ -580,8 +580,8 @@ Partial Public Class MainForm
         With Button57
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button57.Left + Button57.Width + CX
@@ -589,8 +589,8 @@ Partial Public Class MainForm
         With Button58
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
         '3
         XPos = Button1.Left
@@ -599,8 +599,8 @@ Partial Public Class MainForm
         With Button59
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button59.Left + Button59.Width + CX
@@ -608,8 +608,8 @@ Partial Public Class MainForm
         With Button60
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button60.Left + Button60.Width + CX
@@ -617,8 +617,8 @@ Partial Public Class MainForm
         With Button61
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button61.Left + Button61.Width + CX
@@ -626,8 +626,8 @@ Partial Public Class MainForm
         With Button62
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button62.Left + Button62.Width + CX
@@ -635,8 +635,8 @@ Partial Public Class MainForm
         With Button63
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button63.Left + Button63.Width + CX
@@ -644,8 +644,8 @@ Partial Public Class MainForm
         With Button64
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button64.Left + Button64.Width + CX
@@ -653,8 +653,8 @@ Partial Public Class MainForm
         With Button65
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button65.Left + Button65.Width + CX
@@ -662,8 +662,8 @@ Partial Public Class MainForm
         With Button66
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button66.Left + Button66.Width + CX
@@ -671,8 +671,8 @@ Partial Public Class MainForm
         With Button67
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button67.Left + Button67.Width + CX
@@ -680,8 +680,8 @@ Partial Public Class MainForm
         With Button68
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button68.Left + Button68.Width + CX
@@ -689,8 +689,8 @@ Partial Public Class MainForm
         With Button69
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button69.Left + Button69.Width + CX
@@ -698,8 +698,8 @@ Partial Public Class MainForm
         With Button70
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button70.Left + Button70.Width + CX
@@ -707,8 +707,8 @@ Partial Public Class MainForm
         With Button71
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button71.Left + Button71.Width + CX
@@ -716,8 +716,8 @@ Partial Public Class MainForm
         With Button72
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button72.Left + Button72.Width + CX
@@ -725,8 +725,8 @@ Partial Public Class MainForm
         With Button73
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button73.Left + Button73.Width + CX
@@ -734,8 +734,8 @@ Partial Public Class MainForm
         With Button74
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button74.Left + Button74.Width + CX
@@ -743,8 +743,8 @@ Partial Public Class MainForm
         With Button75
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button75.Left + Button75.Width + CX
@@ -752,8 +752,8 @@ Partial Public Class MainForm
         With Button76
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button76.Left + Button76.Width + CX
@@ -761,8 +761,8 @@ Partial Public Class MainForm
         With Button77
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         '4
@@ -772,8 +772,8 @@ Partial Public Class MainForm
         With Button78
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button78.Left + Button78.Width + CX
@@ -781,8 +781,8 @@ Partial Public Class MainForm
         With Button79
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button79.Left + Button79.Width + CX
@@ -790,8 +790,8 @@ Partial Public Class MainForm
         With Button80
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button80.Left + Button80.Width + CX
@@ -799,8 +799,8 @@ Partial Public Class MainForm
         With Button81
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button81.Left + Button81.Width + CX
@@ -808,8 +808,8 @@ Partial Public Class MainForm
         With Button82
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button82.Left + Button82.Width + CX
@@ -817,8 +817,8 @@ Partial Public Class MainForm
         With Button83
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button83.Left + Button83.Width + CX
@@ -826,8 +826,8 @@ Partial Public Class MainForm
         With Button84
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button84.Left + Button84.Width + CX
@@ -835,8 +835,8 @@ Partial Public Class MainForm
         With Button85
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button85.Left + Button85.Width + CX
@@ -844,8 +844,8 @@ Partial Public Class MainForm
         With Button86
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button86.Left + Button86.Width + CX
@@ -853,8 +853,8 @@ Partial Public Class MainForm
         With Button87
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button87.Left + Button87.Width + CX
@@ -862,8 +862,8 @@ Partial Public Class MainForm
         With Button88
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button88.Left + Button88.Width + CX
@@ -871,8 +871,8 @@ Partial Public Class MainForm
         With Button89
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button89.Left + Button89.Width + CX
@@ -880,8 +880,8 @@ Partial Public Class MainForm
         With Button90
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button90.Left + Button90.Width + CX
@@ -889,8 +889,8 @@ Partial Public Class MainForm
         With Button91
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button91.Left + Button91.Width + CX
@@ -898,8 +898,8 @@ Partial Public Class MainForm
         With Button92
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button92.Left + Button92.Width + CX
@@ -907,8 +907,8 @@ Partial Public Class MainForm
         With Button93
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button93.Left + Button93.Width + CX
@@ -916,8 +916,8 @@ Partial Public Class MainForm
         With Button94
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button94.Left + Button94.Width + CX
@@ -925,8 +925,8 @@ Partial Public Class MainForm
         With Button95
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button95.Left + Button95.Width + CX
@@ -934,8 +934,8 @@ Partial Public Class MainForm
         With Button96
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         '5
@@ -945,8 +945,8 @@ Partial Public Class MainForm
         With Button97
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button97.Left + Button97.Width + CX
@@ -954,8 +954,8 @@ Partial Public Class MainForm
         With Button98
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button98.Left + Button98.Width + CX
@@ -963,8 +963,8 @@ Partial Public Class MainForm
         With Button99
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button99.Left + Button99.Width + CX
@@ -972,8 +972,8 @@ Partial Public Class MainForm
         With Button100
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button100.Left + Button100.Width + CX
@@ -981,8 +981,8 @@ Partial Public Class MainForm
         With Button101
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button101.Left + Button101.Width + CX
@@ -990,8 +990,8 @@ Partial Public Class MainForm
         With Button102
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button102.Left + Button102.Width + CX
@@ -999,8 +999,8 @@ Partial Public Class MainForm
         With Button103
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button103.Left + Button103.Width + CX
@@ -1008,8 +1008,8 @@ Partial Public Class MainForm
         With Button104
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button104.Left + Button104.Width + CX
@@ -1017,8 +1017,8 @@ Partial Public Class MainForm
         With Button105
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button105.Left + Button105.Width + CX
@@ -1026,8 +1026,8 @@ Partial Public Class MainForm
         With Button106
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button106.Left + Button106.Width + CX
@@ -1035,8 +1035,8 @@ Partial Public Class MainForm
         With Button107
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button107.Left + Button107.Width + CX
@@ -1044,8 +1044,8 @@ Partial Public Class MainForm
         With Button108
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button108.Left + Button108.Width + CX
@@ -1053,8 +1053,8 @@ Partial Public Class MainForm
         With Button109
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button109.Left + Button109.Width + CX
@@ -1062,8 +1062,8 @@ Partial Public Class MainForm
         With Button110
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button110.Left + Button110.Width + CX
@@ -1071,8 +1071,8 @@ Partial Public Class MainForm
         With Button111
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button111.Left + Button111.Width + CX
@@ -1080,8 +1080,8 @@ Partial Public Class MainForm
         With Button112
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button112.Left + Button112.Width + CX
@@ -1089,8 +1089,8 @@ Partial Public Class MainForm
         With Button113
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button113.Left + Button113.Width + CX
@@ -1098,8 +1098,8 @@ Partial Public Class MainForm
         With Button114
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button114.Left + Button114.Width + CX
@@ -1107,8 +1107,8 @@ Partial Public Class MainForm
         With Button115
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
         '6
         XPos = Button1.Left
@@ -1117,8 +1117,8 @@ Partial Public Class MainForm
         With Button116
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button116.Left + Button116.Width + CX
@@ -1126,8 +1126,8 @@ Partial Public Class MainForm
         With Button117
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button117.Left + Button117.Width + CX
@@ -1135,8 +1135,8 @@ Partial Public Class MainForm
         With Button118
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button118.Left + Button118.Width + CX
@@ -1144,8 +1144,8 @@ Partial Public Class MainForm
         With Button119
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button119.Left + Button119.Width + CX
@@ -1153,8 +1153,8 @@ Partial Public Class MainForm
         With Button120
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button120.Left + Button120.Width + CX
@@ -1162,8 +1162,8 @@ Partial Public Class MainForm
         With Button121
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button121.Left + Button121.Width + CX
@@ -1171,8 +1171,8 @@ Partial Public Class MainForm
         With Button122
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button122.Left + Button122.Width + CX
@@ -1180,8 +1180,8 @@ Partial Public Class MainForm
         With Button123
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button123.Left + Button123.Width + CX
@@ -1189,8 +1189,8 @@ Partial Public Class MainForm
         With Button124
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button124.Left + Button124.Width + CX
@@ -1198,8 +1198,8 @@ Partial Public Class MainForm
         With Button125
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button125.Left + Button125.Width + CX
@@ -1207,8 +1207,8 @@ Partial Public Class MainForm
         With Button126
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button126.Left + Button126.Width + CX
@@ -1216,8 +1216,8 @@ Partial Public Class MainForm
         With Button127
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button127.Left + Button127.Width + CX
@@ -1225,8 +1225,8 @@ Partial Public Class MainForm
         With Button128
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button128.Left + Button128.Width + CX
@@ -1234,8 +1234,8 @@ Partial Public Class MainForm
         With Button129
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button129.Left + Button129.Width + CX
@@ -1243,8 +1243,8 @@ Partial Public Class MainForm
         With Button130
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button130.Left + Button130.Width + CX
@@ -1252,8 +1252,8 @@ Partial Public Class MainForm
         With Button131
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button131.Left + Button131.Width + CX
@@ -1261,8 +1261,8 @@ Partial Public Class MainForm
         With Button132
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button132.Left + Button132.Width + CX
@@ -1270,8 +1270,8 @@ Partial Public Class MainForm
         With Button133
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button133.Left + Button133.Width + CX
@@ -1279,8 +1279,8 @@ Partial Public Class MainForm
         With Button164
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             ' Visible is set to True here, so Button164 is shown after this call even if it was
             ' hidden before. It is placed as the nineteenth key of row 6, right after Button133.
             .Visible = True
@@ -1292,8 +1292,8 @@ Partial Public Class MainForm
         With Button134
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button134.Left + Button134.Width + CX
@@ -1301,8 +1301,8 @@ Partial Public Class MainForm
         With Button135
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button135.Left + Button135.Width + CX
@@ -1310,8 +1310,8 @@ Partial Public Class MainForm
         With Button136
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button136.Left + Button136.Width + CX
@@ -1319,8 +1319,8 @@ Partial Public Class MainForm
         With Button137
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button137.Left + Button137.Width + CX
@@ -1328,8 +1328,8 @@ Partial Public Class MainForm
         With Button138
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button138.Left + Button138.Width + CX
@@ -1337,8 +1337,8 @@ Partial Public Class MainForm
         With Button139
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button139.Left + Button139.Width + CX
@@ -1346,8 +1346,8 @@ Partial Public Class MainForm
         With Button140
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button140.Left + Button140.Width + CX
@@ -1355,8 +1355,8 @@ Partial Public Class MainForm
         With Button141
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button141.Left + Button141.Width + CX
@@ -1364,8 +1364,8 @@ Partial Public Class MainForm
         With Button142
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button142.Left + Button142.Width + CX
@@ -1373,8 +1373,8 @@ Partial Public Class MainForm
         With Button143
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button143.Left + Button143.Width + CX
@@ -1382,8 +1382,8 @@ Partial Public Class MainForm
         With Button144
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button144.Left + Button144.Width + CX
@@ -1391,8 +1391,8 @@ Partial Public Class MainForm
         With Button145
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button145.Left + Button145.Width + CX
@@ -1400,8 +1400,8 @@ Partial Public Class MainForm
         With Button146
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button146.Left + Button146.Width + CX
@@ -1409,8 +1409,8 @@ Partial Public Class MainForm
         With Button147
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button147.Left + Button147.Width + CX
@@ -1418,8 +1418,8 @@ Partial Public Class MainForm
         With Button148
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button148.Left + Button148.Width + CX
@@ -1427,8 +1427,8 @@ Partial Public Class MainForm
         With Button149
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button149.Left + Button149.Width + CX
@@ -1436,8 +1436,8 @@ Partial Public Class MainForm
         With Button150
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button150.Left + Button150.Width + CX
@@ -1445,8 +1445,8 @@ Partial Public Class MainForm
         With Button151
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button151.Left + Button151.Width + CX
@@ -1454,8 +1454,8 @@ Partial Public Class MainForm
         With Button152
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
         '8
         XPos = Button1.Left
@@ -1464,8 +1464,8 @@ Partial Public Class MainForm
         With Button153
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             ' Row 8 (Button153 to Button162) is ten keys long and hidden on every call.
             .Visible = False
         End With
@@ -1475,8 +1475,8 @@ Partial Public Class MainForm
         With Button154
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1485,8 +1485,8 @@ Partial Public Class MainForm
         With Button155
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1495,8 +1495,8 @@ Partial Public Class MainForm
         With Button156
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1505,8 +1505,8 @@ Partial Public Class MainForm
         With Button157
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1515,8 +1515,8 @@ Partial Public Class MainForm
         With Button158
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1525,8 +1525,8 @@ Partial Public Class MainForm
         With Button159
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1535,8 +1535,8 @@ Partial Public Class MainForm
         With Button160
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1545,8 +1545,8 @@ Partial Public Class MainForm
         With Button161
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1555,23 +1555,23 @@ Partial Public Class MainForm
         With Button162
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
         '9
-        XPos = Int(Button1.Left + (ZZ1 * 9.5)) - Int((ZZ1 * 9) / 2)
+        XPos = Int(Button1.Left + (KeyWidth * 9.5)) - Int((KeyWidth * 9) / 2)
 
         ' The left edge comes from the line above: the row centre (Button1.Left plus 9.5 key
-        ' widths) less half of nine key widths. With Button1.Left = 111 and ZZ1 = 89 that is
+        ' widths) less half of nine key widths. With Button1.Left = 111 and KeyWidth = 89 that is
         ' Int(111 + 845.5) - Int(400.5) = 956 - 400 = 556.
         With Button163
             .Left = XPos + CX
             .Top = YPos + CY
-            ' The bar is six keys wide. With ZZ1 = 89 it runs from 556 to 1090, and changing the
-            ' multiplier here moves every key chained after it.
-            .Width = ZZ1 * 6
-            .Height = ZZ2
+            ' The bar is six keys wide. With KeyWidth = 89 it runs from 556 to 1090, and changing
+            ' the multiplier here moves every key chained after it.
+            .Width = KeyWidth * 6
+            .Height = KeyHeight
         End With
 
         XPos = Button163.Left + Button163.Width + CX
@@ -1579,8 +1579,8 @@ Partial Public Class MainForm
         With Button165
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1 * 6
-            .Height = ZZ2
+            .Width = KeyWidth * 6
+            .Height = KeyHeight
             ' Button165 to Button168 and Button171 are hidden on every call, even though they are
             ' still sized and placed.
             .Visible = False
@@ -1591,8 +1591,8 @@ Partial Public Class MainForm
         With Button166
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1601,8 +1601,8 @@ Partial Public Class MainForm
         With Button167
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1611,8 +1611,8 @@ Partial Public Class MainForm
         With Button168
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
@@ -1624,8 +1624,8 @@ Partial Public Class MainForm
         With Button169
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
         End With
 
         XPos = Button169.Left + Button169.Width + CX
@@ -1633,9 +1633,9 @@ Partial Public Class MainForm
         With Button170
             .Left = XPos + CX
             .Top = YPos + CY
-            ' Button170 is two keys wide; with ZZ1 = 89 it spans 178 pixels.
-            .Width = ZZ1 * 2
-            .Height = ZZ2
+            ' Button170 is two keys wide; with KeyWidth = 89 it spans 178 pixels.
+            .Width = KeyWidth * 2
+            .Height = KeyHeight
         End With
 
         XPos = Button170.Left + Button170.Width + CX
@@ -1643,8 +1643,8 @@ Partial Public Class MainForm
         With Button171
             .Left = XPos + CX
             .Top = YPos + CY
-            .Width = ZZ1
-            .Height = ZZ2
+            .Width = KeyWidth
+            .Height = KeyHeight
             .Visible = False
         End With
 
