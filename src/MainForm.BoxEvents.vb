@@ -10,8 +10,7 @@ Partial Public Class MainForm
     Private Sub SuggestionBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SuggestionBox.Click
 
 
-        Dim n, temp As Single
-        n = EditorTextBox.SelectionStart
+        Dim temp As Single
         Dim S1, S2 As String
         S1 = Mid(EditorTextBox.Text, 1, EditorTextBox.SelectionStart)
         S2 = Mid(EditorTextBox.Text, EditorTextBox.SelectionStart + 1, Len(EditorTextBox.Text))

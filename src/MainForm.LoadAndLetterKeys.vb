@@ -286,8 +286,8 @@ Partial Public Class MainForm
     Private Sub MainForm_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         Dim Hor As Single
         Dim Ver As Single
-        ' MouseButtons.None is 0, so any held button drags.
-        If e.Button > 0 Then
+        ' Any held button drags.
+        If e.Button <> MouseButtons.None Then
             Hor = e.X - PresentX
             ' The form moves with the pointer, so the next e.X is again near PresentX. Each move
             ' applies only the new delta.
@@ -351,13 +351,11 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
-        Dim Res As String
+        Dim Res As MsgBoxResult
         ClearButton.BorderStyle = BorderStyle.Fixed3D
         If Len(Trim(EditorTextBox.Text)) > 0 Then
-            ' MsgBox returns a MsgBoxResult. Stored in a String it becomes its number as text, and
-            ' Yes is 6.
             Res = MsgBox("Are You Sure ?", MsgBoxStyle.YesNo, "Cuation!")
-            If Res = "6" Then
+            If Res = MsgBoxResult.Yes Then
                 EditorTextBox.Text = ""
             End If
         End If
@@ -412,7 +410,6 @@ Partial Public Class MainForm
         Dim cstp, LenPos As Single
         Dim chword As String
         Dim i, locat, st As Integer
-        Dim v, w, h2 As Single
         cstp = EditorTextBox.SelectionStart
         ' Mid is 1-based, and a length of 0 gives "", so a caret at 0 inserts at the front. For
         ' example, "abcd" with the caret at 2 and ch "x" gives "ab" & "x" & "cd".
@@ -424,18 +421,12 @@ Partial Public Class MainForm
         chword = ""
         ' Suggestions are looked up only once the trimmed text has at least two characters.
         If Len(Trim(EditorTextBox.Text)) > 1 Then
-            Dim ss As System.Drawing.Size = System.Windows.Forms.TextRenderer.MeasureText(EditorTextBox.Text, EditorTextBox.Font)
-            ' num1 is the 0-based index of the last inserted character. Its screen position
-            ' anchors the suggestion box.
-            Dim num1 As Integer = EditorTextBox.SelectionStart - 1
-            i = EditorTextBox.GetLineFromCharIndex(num1)
-            Dim pt As Point = EditorTextBox.GetPositionFromCharIndex(num1)
-            Dim num22 As Integer = EditorTextBox.GetCharIndexFromPosition(pt)
-            v = pt.X
-            w = pt.Y
-            h2 = ss.Height
+            ' lastCharIndex is the 0-based index of the last inserted character. Its screen
+            ' position anchors the suggestion box.
+            Dim lastCharIndex As Integer = EditorTextBox.SelectionStart - 1
+            Dim pt As Point = EditorTextBox.GetPositionFromCharIndex(lastCharIndex)
             ' st is the same character as a 1-based index for Mid.
-            st = num1 + 1
+            st = lastCharIndex + 1
             Dim tmp As Single
             tmp = 0
             LenPos = Len(EditorTextBox.Text)
@@ -457,9 +448,9 @@ Partial Public Class MainForm
             ' One-character words get no lookup.
             If Len(Trim(chword)) > 1 Then
                 ' FindString returns the index of the first item beginning with the text, ignoring
-                ' case, or -1 if none does.
+                ' case, or NoMatches if none does.
                 locat = WordList.FindString(Trim(chword))
-                If locat <> -1 Then
+                If locat <> ListBox.NoMatches Then
                     WordList.SelectedIndex = locat
                     SuggestionBox.Items.Clear()
                     ' Only the five items from locat onward are checked, so matches must sit next
@@ -479,8 +470,8 @@ Partial Public Class MainForm
                         ' GetPositionFromCharIndex gives editor client coordinates. Adding the
                         ' editor's Left and Top converts them to form coordinates, and the box
                         ' drops a further 16% of the editor height below the line.
-                        SuggestionBox.Left = v + EditorTextBox.Left
-                        SuggestionBox.Top = w + (EditorTextBox.Top) + (EditorTextBox.Height * 0.16)
+                        SuggestionBox.Left = pt.X + EditorTextBox.Left
+                        SuggestionBox.Top = pt.Y + (EditorTextBox.Top) + (EditorTextBox.Height * 0.16)
                         SuggestionBox.Visible = True
                     Else
                         SuggestionBox.Visible = False

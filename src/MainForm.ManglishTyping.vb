@@ -15,7 +15,7 @@ Partial Public Class MainForm
 
         ' MS records whether a rule in the current branch has already written to the display. The
         ' fallback rule at the end of a branch runs only when nothing more specific matched.
-        Dim MF, MVF, MC, MS, M3, M4 As Single
+        Dim MF, MVF, MC, MS As Single
 
         ' Leading and trailing spaces are dropped, so Q counts positions in the trimmed string.
         ' Every later lookup trims MST again and sees the same characters.
@@ -25,12 +25,10 @@ Partial Public Class MainForm
         ManglishDispay.Text = ""
         MF = 0
         MC = 0
-        Dim Q1 As Single = 1
-        Dim Q2 As Single = Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(MST))
         ' Q is a Single but only ever holds whole numbers from 1 to the trimmed length, matching
         ' the 1-based positions Mid uses. Position Q-1 is read only under Q > 1 and Q-2 only under
         ' Q > 2, so lookbehind never goes before the start.
-        For Q As Single = Q1 To Q2
+        For Q As Single = 1 To Microsoft.VisualBasic.Len(Microsoft.VisualBasic.Trim(MST))
             ' Reset for every character, so MVF reflects only the branch taken for this position.
             MVF = 0
             ' An "a" after a consonant matches no rule here and writes nothing, because the

@@ -30,9 +30,7 @@ Partial Public Class MainForm
 
         ' The case labels must match the item text exactly, so keep any renamed menu items in step
         ' with them.
-        Dim tt As String = Trim(MenuListBox.Text)
-
-        Select Case tt
+        Select Case Trim(MenuListBox.Text)
             Case "Basic Keypad"
                 NormalKeyPad(SW, SH)
                 ' The menu is rebuilt so it offers only the keypad that is not currently shown.
